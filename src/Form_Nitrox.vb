@@ -116,16 +116,18 @@ Public Class Form_Nitrox
 
     Private Sub ButtonResetAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonResetAll.Click
         ' Setting Checked in code raises CheckedChanged, not Click, so the radio Click handlers
-        ' below do not run here.
+        ' below do not run here and WaterDensity is called directly.
         Call Reset.resetall()
         RadioButton_Metres.Checked = True
         RadioButton_Salt.Checked = True
+        Call Reset.WaterDensity()
     End Sub
 
     Private Sub ResetAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetAllToolStripMenuItem.Click
         Call Reset.resetall()
         RadioButton_Metres.Checked = True
         RadioButton_Salt.Checked = True
+        Call Reset.WaterDensity()
     End Sub
 
     Private Sub Button_calculate_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_calculate_1.Click
