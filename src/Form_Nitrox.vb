@@ -131,8 +131,8 @@ Public Class Form_Nitrox
     End Sub
 
     Private Sub Button_calculate_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_calculate_1.Click
-        ' The empty check must come before the range test, because comparing empty text with a
-        ' number raises a conversion error rather than failing the test.
+        ' The empty check must come before the range test, because Val reads empty text as 0 and
+        ' the range message would be shown instead.
         If TextBox_O2percent_1.Text = "" Then
             ' Error message and return focus with O2% value is missing.
             MessageBox.Show("You must enter a value for O2%", "O2% value missing", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -141,7 +141,7 @@ Public Class Form_Nitrox
             Exit Sub
         End If
         ' O2% is accepted only from 21 to 40; the same limits apply in area 3.
-        If Val(TextBox_O2percent_1.Text < 21) Or Val(TextBox_O2percent_1.Text > 40) Then
+        If Val(TextBox_O2percent_1.Text) < 21 Or Val(TextBox_O2percent_1.Text) > 40 Then
             ' Error message and return focus with O2% value outside limits.
             MessageBox.Show("Enter an O2% of between 21% and 40%", "O2% value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_O2percent_1.Focus()
@@ -190,8 +190,8 @@ Public Class Form_Nitrox
     End Sub
 
     Private Sub Button_calculate_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_calculate_2.Click
-        ' The empty check must come before the range tests, because comparing empty text with a
-        ' number raises a conversion error.
+        ' The empty check must come before the range tests, because Val reads empty text as 0 and
+        ' the range message would be shown instead.
         If TextBox_MOD_2.Text = "" Then
             ' Error message and return focus with MOD value is missing.
             MessageBox.Show("You must enter a value for MOD", "MOD value missing", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -200,14 +200,14 @@ Public Class Form_Nitrox
             Exit Sub
         End If
         ' The MOD must be from 1 to 40 when metric is set, or from 1 to 130 when it is not.
-        If metric = True And (Val(TextBox_MOD_2.Text < 1) Or Val(TextBox_MOD_2.Text > 40)) Then
+        If metric = True And (Val(TextBox_MOD_2.Text) < 1 Or Val(TextBox_MOD_2.Text) > 40) Then
             ' Error message and return focus with MOD value outside limits.
             MessageBox.Show("Enter a MOD to 40 metres", "MOD input value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_MOD_2.Focus()
             TextBox_MOD_2.SelectAll()
             Exit Sub
         End If
-        If Not metric And (Val(TextBox_MOD_2.Text < 1) Or Val(TextBox_MOD_2.Text > 130)) Then
+        If Not metric And (Val(TextBox_MOD_2.Text) < 1 Or Val(TextBox_MOD_2.Text) > 130) Then
             ' Error message and return focus with MOD value outside limits.
             MessageBox.Show("Enter a MOD to 130 feet", "MOD input value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_MOD_2.Focus()
@@ -251,14 +251,14 @@ Public Class Form_Nitrox
             TextBox_MOD_3.SelectAll()
             Exit Sub
         End If
-        If metric = True And (Val(TextBox_MOD_3.Text < 1) Or Val(TextBox_MOD_3.Text > 40)) Then
+        If metric = True And (Val(TextBox_MOD_3.Text) < 1 Or Val(TextBox_MOD_3.Text) > 40) Then
             ' Error message and return focus with MOD value outside limits.
             MessageBox.Show("Enter a MOD to 40 metres", "MOD input value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_MOD_3.Focus()
             TextBox_MOD_3.SelectAll()
             Exit Sub
         End If
-        If Not metric And (Val(TextBox_MOD_3.Text < 1) Or Val(TextBox_MOD_3.Text > 130)) Then
+        If Not metric And (Val(TextBox_MOD_3.Text) < 1 Or Val(TextBox_MOD_3.Text) > 130) Then
             ' Error message and return focus with MOD value outside limits.
             MessageBox.Show("Enter a MOD to 130 feet", "MOD input value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_MOD_3.Focus()
@@ -273,7 +273,7 @@ Public Class Form_Nitrox
             TextBox_O2percent_3.SelectAll()
             Exit Sub
         End If
-        If Val(TextBox_O2percent_3.Text < 21) Or Val(TextBox_O2percent_3.Text > 40) Then
+        If Val(TextBox_O2percent_3.Text) < 21 Or Val(TextBox_O2percent_3.Text) > 40 Then
             ' Error message and return focus with O2% value outside limits.
             MessageBox.Show("Enter an O2% of between 21% and 40%", "O2% value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             TextBox_O2percent_3.Focus()

@@ -43,7 +43,11 @@ Public Class CalculationsTests
     <InlineData(3, "0", "32", "MOD input value incorrect")>
     <InlineData(3, "30", "", "O2% value missing")>
     <InlineData(3, "30", "20", "O2% value incorrect")>
-    Public Sub MissingOrOutOfRangeInputShowsItsMessage(ByVal area As Integer, ByVal depth As String, ByVal o2 As String, ByVal caption As String)
+    <InlineData(1, "", "abc", "O2% value incorrect")>
+    <InlineData(2, "abc", "", "MOD input value incorrect")>
+    <InlineData(3, "abc", "32", "MOD input value incorrect")>
+    <InlineData(3, "30", "abc", "O2% value incorrect")>
+    Public Sub MissingOutOfRangeOrPastedTextInputShowsItsMessage(ByVal area As Integer, ByVal depth As String, ByVal o2 As String, ByVal caption As String)
         w.TextBox_O2percent_1.Text = o2
         w.TextBox_MOD_2.Text = depth
         w.TextBox_MOD_3.Text = depth
