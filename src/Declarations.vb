@@ -5,10 +5,10 @@
 Module Declarations
     'variable decarations
     'for unit of measure
-    Public water As Single 'feet: water = 33 saltwater, water = 34 freshwater. Metres: water = 10 saltwater, water = 10.3 freshwater.
     ''' <summary>
     ''' water is a Single because the fresh-water metric value, 10.3, is fractional.
     ''' </summary>
+    Public water As Single 'feet: water = 33 saltwater, water = 34 freshwater. Metres: water = 10 saltwater, water = 10.3 freshwater.
     Public metric As Boolean 'using boolean. Metric system true = metres, false = feet
     'for MOD Calculator
     Public O2percent_1, ppO2_1, MOD_1, EAD_1, N2percent_1, ppN2_1, AP_1 As Single
